@@ -147,7 +147,7 @@ Partial Public Class AnaFrm
             If My.Computer.FileSystem.FileExists(My.Settings.x264PresetDsyYeri) Then
                 x264MP4presetYolu = My.Settings.x264PresetDsyYeri
             Else
-                x264MP4presetYolu = Application.StartupPath & "\libx264-hq.ffpreset"
+                x264MP4presetYolu = System.IO.Path.Combine(Application.StartupPath, "libx264-hq.ffpreset")
                 My.Settings.x264PresetDsyYeri = x264MP4presetYolu
                 My.Settings.Save()
             End If
@@ -547,7 +547,7 @@ Partial Public Class AnaFrm
 
                     'Set the output path to the saved target folder and the default output name
                     HedefKlasorYoluTxt.Text = GetSetting(Application.ProductName, "Ayarlar", "Saklama Dizini", "C:\Users\" + KullAdi + "\Videos\")
-                    HedefKlasorYoluTxt.Text = HedefKlasorYoluTxt.Text + "\" + OutputDefault
+                    HedefKlasorYoluTxt.Text = System.IO.Path.Combine(HedefKlasorYoluTxt.Text, OutputDefault)
                     'Open the combobox drop down automatically so user knows to select the file type
                     CombodanUzantiSec.DroppedDown = True
                 End If
@@ -585,8 +585,7 @@ Partial Public Class AnaFrm
     End Sub
 
     ''' <summary>
-    ''' This runs when ffmpeg exits, whether by finishing, failing or being killed. The 500 ms sleep
-    ''' blocks the event thread, not the UI thread.
+    ''' This runs on the UI thread when ffmpeg exits, whether by finishing, failing or being killed.
     ''' </summary>
     Public Sub KodlamaOlayindanCik(ByVal sender As Object, ByVal e As System.EventArgs)
         'Routine to use when the encode has finished processing
@@ -752,11 +751,8 @@ Partial Public Class AnaFrm
             End If
         End With
 
-        'Create instance of the main kodlama thread object
-        KodlananKonu = New Threading.Thread(AddressOf AnaKoadalamaYap)
-
-        'Start the main encoding thread
-        KodlananKonu.Start()
+        'Run the main encoding loop on the UI thread; it pumps the form's messages itself
+        AnaKoadalamaYap()
     End Sub
 
 
@@ -765,8 +761,8 @@ Partial Public Class AnaFrm
         Try
             'Set the target program to run
             Surec = New System.Diagnostics.Process
-            ' No SynchronizingObject is set, so KodlamaOlayindanCik runs on a thread-pool thread
-            ' rather than the UI thread.
+            ' KodlamaOlayindanCik is raised on the form's UI thread, the only one that may touch controls.
+            Surec.SynchronizingObject = Me
             AddHandler Surec.Exited, AddressOf KodlamaOlayindanCik
 
             'Configure the ffmpeg process
@@ -774,7 +770,6 @@ Partial Public Class AnaFrm
             Surec.StartInfo.Arguments = KodlananExeKomut     'Assign the command for the encode process
 
             'Set command interface for the encode configuration
-            Surec.EnableRaisingEvents = True
             Surec.StartInfo.CreateNoWindow = True
             ' Only standard error is read below, because ffmpeg writes its log and progress lines
             ' there. Redirection requires UseShellExecute to be False.
@@ -838,10 +833,13 @@ Partial Public Class AnaFrm
                 ElseIf MetinAkisi.Contains("time=") Then    'Obtain the current encoded time from the progress line
                     positiontext = MetinAkisi.IndexOf("time=")
                     positiontext2 = MetinAkisi.IndexOf("bitrate=", positiontext)
-                    ' The value is the text between "time=" and "bitrate=". Val reads only the
-                    ' leading number and stops at the first other character. "time=41.60 bitrate="
-                    ' gives 41.6, and the Integer assignment rounds it to 42.
-                    ilerlemeBarDegeri = Val(MetinAkisi.Substring(positiontext + 5, (positiontext2 - positiontext - 5)))
+                    ' The value is the text between "time=" and "bitrate=", in seconds ("time=41.60") or,
+                    ' from today's ffmpeg, as hh:mm:ss ("time=00:00:41.60"). Each part is read with Val,
+                    ' which stops at the first other character; both give 41.6, and the Integer
+                    ' assignment rounds it to 42.
+                    For Each zamanParcasi As String In MetinAkisi.Substring(positiontext + 5, (positiontext2 - positiontext - 5)).Split(":"c)
+                        ilerlemeBarDegeri = ilerlemeBarDegeri * 60 + Val(zamanParcasi)
+                    Next
 
                     'Display the progress as a percentage
                     Lblilerleme.Text = "İlerleme Barı: " & Int(ilerlemeBarDegeri / KodlamaSuresi * 100) & "%"
@@ -877,6 +875,10 @@ Partial Public Class AnaFrm
                     Kodlamaiptali = False
                 End If
             Loop Until KodlamaAkisi.EndOfStream = True 'Repeat this loop until the end of the log has been reached
+
+            ' Exited is raised only now that the whole log has been read, so the form is reset after it.
+            Surec.EnableRaisingEvents = True
+            Surec.WaitForExit()
 
         Catch ex As Exception
             tsBasla.Enabled = True

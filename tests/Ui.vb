@@ -2,13 +2,13 @@
 
 ''' <summary>
 ''' Runs a test's steps the way the program runs: on a single-threaded apartment thread of their own,
-''' which owns every form and control it makes. Modal windows on that thread are answered from a timer,
-''' as a user would answer them.
+''' which owns every form and control it makes. A timer on that thread answers modal windows and acts
+''' on what it sees, as a user would.
 ''' </summary>
 Friend Class Ui
 
-    Private ReadOnly Rules As New List(Of KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)))
-    Private ReadOnly Seen As New HashSet(Of Form)
+    ''' <summary>Each rule acts once, when it returns True.</summary>
+    Private ReadOnly Rules As New List(Of Func(Of Boolean))
     Private Failure As Exception
 
     ''' <summary>Runs the steps on a new UI thread and rethrows what they throw.</summary>
@@ -39,13 +39,37 @@ Friend Class Ui
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
+    ''' <summary>
+    ''' Shows the program's main form, its default instance on this thread, as a later start with these
+    ''' saved paths; ffmpeg is Debian's unless told, the x264 preset file the one shipped beside the program.
+    ''' </summary>
+    Friend Shared Function ShowMain(Optional source As String = "", Optional target As String = "", Optional ffmpeg As String = "/usr/bin/ffmpeg") As AnaFrm
+        Dim settings = talratra.My.MySettings.Default
+        settings.ProgramsBaslangicinda = False
+        settings.ffMPegDsyYeri = ffmpeg
+        settings.x264PresetDsyYeri = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "libx264-hq.ffpreset")
+        settings.KaynakDsyYolu = source
+        settings.HedefKlasorYolu = target
+        settings.Comboindexi = 0
+        settings.MesajGoster = False
+        settings.SesVer = False
+        Dim main = talratra.My.MyProject.Forms.AnaFrm
+        main.Show()
+        Return main
+    End Function
+
     ''' <summary>The next window shown whose title contains the text gets the answer.</summary>
     Friend Sub Answer(title As String, reply As Action(Of Form))
         Answer(Function(f) f.Text.Contains(title), reply)
     End Sub
 
     Friend Sub Answer(shown As Func(Of Form, Boolean), reply As Action(Of Form))
-        Rules.Add(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(shown, reply))
+        Rules.Add(Function()
+                      Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(o) o.Visible AndAlso shown(o))
+                      If f Is Nothing Then Return False
+                      reply(f)
+                      Return True
+                  End Function)
     End Sub
 
     ''' <summary>Answers a message box with the button that gives this result.</summary>
@@ -53,13 +77,22 @@ Friend Class Ui
         Answer(title, Sub(f) Click(f, result))
     End Sub
 
-    Friend Shared Sub Click(f As Form, result As DialogResult)
-        ' Mono's message boxes leave DialogResult unset on their buttons: they are known by their text.
-        Buttons(f).First(Function(b) b.DialogResult = result OrElse b.Text.Replace("&", "") = result.ToString()).PerformClick()
+    ''' <summary>Answers Mono's file dialog: types the path as the file name and presses Open or Save.</summary>
+    Friend Sub ChooseFile(title As String, path As String)
+        Answer(title, Sub(f)
+                          All(Of ComboBox)(f).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                          All(Of Button)(f).First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+                      End Sub)
     End Sub
 
-    Friend Shared Function Buttons(c As Control) As IEnumerable(Of Button)
-        Return c.Controls.OfType(Of Button).Concat(c.Controls.Cast(Of Control).SelectMany(AddressOf Buttons))
+    Friend Shared Sub Click(f As Form, result As DialogResult)
+        ' Mono's message boxes leave DialogResult unset on their buttons: they are known by their text.
+        All(Of Button)(f).First(Function(b) b.DialogResult = result OrElse b.Text.Replace("&", "") = result.ToString()).PerformClick()
+    End Sub
+
+    ''' <summary>The controls of that type in a window, at any depth.</summary>
+    Friend Shared Function All(Of T As Control)(c As Control) As IEnumerable(Of T)
+        Return c.Controls.OfType(Of T).Concat(c.Controls.Cast(Of Control).SelectMany(Function(child) All(Of T)(child)))
     End Function
 
     ''' <summary>Pumps messages until the condition holds.</summary>
@@ -72,6 +105,19 @@ Friend Class Ui
         Loop
     End Sub
 
+    ''' <summary>Records every text a control or tool strip item shows, from the text it has now.</summary>
+    Friend Shared Function Texts(item As Control) As List(Of String)
+        Dim seen As New List(Of String) From {item.Text}
+        AddHandler item.TextChanged, Sub() seen.Add(item.Text)
+        Return seen
+    End Function
+
+    Friend Shared Function Texts(item As ToolStripItem) As List(Of String)
+        Dim seen As New List(Of String) From {item.Text}
+        AddHandler item.TextChanged, Sub() seen.Add(item.Text)
+        Return seen
+    End Function
+
     Private Sub Look(sender As Object, e As EventArgs)
         If Failure IsNot Nothing Then
             ' A failed check closes every window, so that the test ends with it.
@@ -80,18 +126,16 @@ Friend Class Ui
             Next
             Return
         End If
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If Not f.Visible OrElse Seen.Contains(f) Then Continue For
-            Dim rule = Rules.FirstOrDefault(Function(r) r.Key(f))
-            If rule.Key Is Nothing Then Continue For
-            Seen.Add(f)
-            Rules.Remove(rule)
+        For Each rule In Rules.ToList()
             Try
-                rule.Value.Invoke(f)
+                If rule() Then
+                    Rules.Remove(rule)
+                    Return
+                End If
             Catch ex As Exception
                 Failure = ex
+                Return
             End Try
-            Return
         Next
     End Sub
 End Class
