@@ -79,7 +79,7 @@ Partial Public Class AnaFrm
         Dim Response As System.Net.HttpWebResponse
         Dim reader As System.IO.StreamReader
         Dim address As String
-        address = "https://updates.example/surum.txt"  ' version text file
+        address = My.Settings.GuncellemeAdresi & "surum.txt"  ' version text file
 
         Request = DirectCast(System.Net.WebRequest.Create(address), System.Net.HttpWebRequest)
         Response = DirectCast(Request.GetResponse(), System.Net.HttpWebResponse)
@@ -93,7 +93,7 @@ Partial Public Class AnaFrm
             MsgBox("Güncelleme Gelmiş Lütfen Yapınız...", , )
             Label1.Text = "Güncelleme Geldi"
         Else
-            WebBrowser1.Navigate("https://updates.example/setup.exe")
+            WebBrowser1.Navigate(My.Settings.GuncellemeAdresi & "setup.exe")
 
         End If
     End Sub
@@ -127,6 +127,7 @@ Partial Public Class AnaFrm
             MsgBox("Bilgisayarınız İnternete Bağlanamadı !", , )
 
         End If
+        CheckForUpdates()
         ' GetSetting reads the per-user VB program settings in the registry. The fallback is the
         ' Videos folder under the current user's profile.
         HedefKlasorYoluTxt.Text = GetSetting(Application.ProductName, "Ayarlar", "Saklama Dizini", "C:\Users\" + KullAdi + "\Videos\")

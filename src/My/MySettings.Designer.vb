@@ -147,6 +147,18 @@ Namespace My
                 Me("SesVer") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://updates.example/")>  _
+        Public Property GuncellemeAdresi() As String
+            Get
+                Return CType(Me("GuncellemeAdresi"),String)
+            End Get
+            Set
+                Me("GuncellemeAdresi") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
