@@ -82,6 +82,8 @@ Friend Class Ui
 
     ''' <summary>Answers Mono's file dialog: types the path as the file name and presses Open or Save.</summary>
     Friend Sub ChooseFile(title As String, path As String)
+        ' The dialog may open at the Desktop folder, which the tests' fresh home lacks.
+        IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
         Answer(title, Sub(f)
                           All(Of ComboBox)(f).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
                           All(Of Button)(f).First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
