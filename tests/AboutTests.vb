@@ -28,15 +28,11 @@ Public Class AboutTests
     Public Sub SteamLinkGoesToProcessStart()
         Ui.Run(Sub(user)
                    ' Process.Start has no browser for the address here: the link's own Catch tells so.
-                   Dim told = False
-                   user.Answer("Web Açılış Sorunu", Sub(f)
-                                                       told = True
-                                                       Ui.Click(f, DialogResult.OK)
-                                                   End Sub)
+                   Dim told = user.Press("Web Açılış Sorunu", DialogResult.OK)
                    Dim about As New FrmHkk
                    about.Show()
                    GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(about.LblWebLink, {New LinkLabelLinkClickedEventArgs(about.LblWebLink.Links(0))})
-                   Assert.True(told)
+                   Assert.True(told())
                End Sub)
     End Sub
 End Class

@@ -65,22 +65,14 @@ Public Class MainWindowTests
         Dim target = Path.Combine(NewFolder(), "klip_Encoded")
         Ui.Run(Sub(user)
                    Dim main = Ui.ShowMain(Clip(4), target)
-                   Dim missing = 0
-                   user.Answer("Dosya yok", Sub(f)
-                                               missing += 1
-                                               Ui.Click(f, DialogResult.OK)
-                                           End Sub)
+                   Dim missing = user.Press("Dosya yok", DialogResult.OK)
                    main.tsDosyaAc.PerformClick()
-                   Assert.Equal(1, missing)
+                   Assert.True(missing())
                    ' With the file there it goes to Process.Start, which has no program for it here.
                    File.WriteAllText(target & ".avi", "")
-                   Dim opened = False
-                   user.Answer("Varsayılan Program olmayabilir", Sub(f)
-                                                                     opened = True
-                                                                     Ui.Click(f, DialogResult.OK)
-                                                                 End Sub)
+                   Dim opened = user.Press("Varsayılan Program olmayabilir", DialogResult.OK)
                    main.tsDosyaAc.PerformClick()
-                   Assert.True(opened)
+                   Assert.True(opened())
                End Sub)
     End Sub
 
@@ -128,13 +120,9 @@ Public Class MainWindowTests
     Public Sub HelpShowsTheHelpMessage()
         Ui.Run(Sub(user)
                    Dim main = Ui.ShowMain()
-                   Dim shown = False
-                   user.Answer("İlk Başlama Yardım Mesajı", Sub(f)
-                                                              shown = True
-                                                              Ui.Click(f, DialogResult.OK)
-                                                          End Sub)
+                   Dim shown = user.Press("İlk Başlama Yardım Mesajı", DialogResult.OK)
                    main.tsYardimMesajiAc.PerformClick()
-                   Assert.True(shown)
+                   Assert.True(shown())
                End Sub)
     End Sub
 
@@ -157,19 +145,15 @@ Public Class MainWindowTests
                    Dim main = Ui.ShowMain(Clip(60, "640x480"), target)
                    main.CombodanUzantiSec.SelectedIndex = 9
                    main.Size = New Drawing.Size(680, 330)
-                   Dim asked = False
-                   user.Answer("Hala Kodlama olabilir", Sub(f)
-                                                           asked = True
-                                                           Ui.Click(f, DialogResult.No)
-                                                       End Sub)
+                   Dim asked = user.Press("Hala Kodlama olabilir", DialogResult.No)
                    ' Once the encode has moved, the user closes the window, says No, and then cancels.
                    AddHandler main.tsDahiliPozisyon.TextChanged, Sub()
-                                                                      If main.tsPBKodlama.Value = 0 OrElse asked Then Return
+                                                                      If main.tsPBKodlama.Value = 0 OrElse asked() Then Return
                                                                       main.Close()
                                                                       main.tsiptal.PerformClick()
                                                                   End Sub
                    main.tsBasla.PerformClick()
-                   Assert.True(asked)
+                   Assert.True(asked())
                    Assert.False(main.IsDisposed)
                    Assert.Equal(Clip(60, "640x480"), MySettings.Default.KaynakDsyYolu)
                    Assert.Equal(target, MySettings.Default.HedefKlasorYolu)

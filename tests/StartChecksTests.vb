@@ -8,13 +8,9 @@ Public Class StartChecksTests
     Public Sub MissingTargetFolderStops()
         Ui.Run(Sub(user)
                    Dim main = Ui.ShowMain(Clip(4), "/yok/klasor/klip_Encoded")
-                   Dim asked = False
-                   user.Answer("Dizin Yolunu Bulamadı", Sub(f)
-                                                           asked = True
-                                                           Ui.Click(f, DialogResult.OK)
-                                                       End Sub)
+                   Dim asked = user.Press("Dizin Yolunu Bulamadı", DialogResult.OK)
                    main.tsBasla.PerformClick()
-                   Assert.True(asked)
+                   Assert.True(asked())
                    Assert.Equal("Durum : Boşta", main.tsDurumLbl.Text)
                    Assert.True(main.tsBasla.Enabled)
                End Sub)

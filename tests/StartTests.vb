@@ -45,13 +45,9 @@ Public Class StartTests
     Public Sub FirstStartShowsTheHelpAndDropsTheFormatListDown()
         MySettings.Default.ProgramsBaslangicinda = True
         Ui.Run(Sub(user)
-                   Dim help = False
-                   user.Answer("İlk Başlama Yardım Mesajı", Sub(f)
-                                                              help = True
-                                                              Ui.Click(f, DialogResult.OK)
-                                                          End Sub)
+                   Dim help = user.Press("İlk Başlama Yardım Mesajı", DialogResult.OK)
                    Start(user, Sub(main)
-                                   Assert.True(help)
+                                   Assert.True(help())
                                    Assert.True(main.CombodanUzantiSec.DroppedDown)
                                End Sub)
                End Sub)

@@ -75,10 +75,19 @@ Friend Class Ui
                   End Function)
     End Sub
 
-    ''' <summary>Answers a message box with the button that gives this result.</summary>
-    Friend Sub Press(title As String, result As DialogResult)
-        Answer(title, Sub(f) Click(f, result))
-    End Sub
+    ''' <summary>Answers a message box with the button that gives this result; the function tells whether it came.</summary>
+    Friend Function Press(title As String, result As DialogResult) As Func(Of Boolean)
+        Return Press(Function(f) f.Text.Contains(title), result)
+    End Function
+
+    Friend Function Press(shown As Func(Of Form, Boolean), result As DialogResult) As Func(Of Boolean)
+        Dim answered = False
+        Answer(shown, Sub(f)
+                          answered = True
+                          Click(f, result)
+                      End Sub)
+        Return Function() answered
+    End Function
 
     ''' <summary>Answers Mono's file dialog: types the path as the file name and presses Open or Save.</summary>
     Friend Sub ChooseFile(title As String, path As String)

@@ -7,13 +7,9 @@ Public Class UpdateTests
                    ' The program's own version, as Application.ProductVersion gives it to the program.
                    Dim version = GetType(AnaFrm).Assembly.GetCustomAttributes(GetType(Reflection.AssemblyInformationalVersionAttribute), False).Cast(Of Reflection.AssemblyInformationalVersionAttribute).Single().InformationalVersion
                    UpdateServer.Surum = "sürüm " & version & vbLf
-                   Dim told = False
-                   user.Answer(Function(f) f.GetType().Name = "MessageBoxForm", Sub(f)
-                                                                                  told = True
-                                                                                  Ui.Click(f, DialogResult.OK)
-                                                                              End Sub)
+                   Dim told = user.Press(Function(f) f.GetType().Name = "MessageBoxForm", DialogResult.OK)
                    Dim main = Ui.ShowMain()
-                   Assert.True(told)
+                   Assert.True(told())
                    Assert.Equal("Güncelleme Geldi", main.Label1.Text)
                End Sub)
     End Sub
