@@ -14,7 +14,7 @@ Friend Class Ui
     ''' <summary>Runs the steps on a new UI thread and rethrows what they throw.</summary>
     Friend Shared Sub Run(steps As Action(Of Ui))
         ' Every start checks for updates: at the tests' own server, which has none unless a test says so.
-        talratra.My.MySettings.Default.GuncellemeAdresi = UpdateServer.Address
+        talratra.My.MySettings.Default("GuncellemeAdresi") = UpdateServer.Address
         UpdateServer.Surum = ""
         Dim failure As Exception = Nothing
         Dim thread As New Threading.Thread(

@@ -29,4 +29,27 @@ Public Class UpdateTests
                End Sub)
         Assert.Equal(asked + 1, UpdateServer.Requests("/surum.txt"))
     End Sub
+
+    ''' <summary>The README's start sets the update address in the built talratra.exe.config; the started program must ask there.</summary>
+    <Fact>
+    Public Sub TheStartedProgramAsksTheAddressInItsConfigFile()
+        Dim folder = Media.NewFolder()
+        For Each built In IO.Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory)
+            IO.File.Copy(built, IO.Path.Combine(folder, IO.Path.GetFileName(built)), True)
+        Next
+        Dim config = IO.Path.Combine(folder, "talratra.exe.config")
+        IO.File.WriteAllText(config, Text.RegularExpressions.Regex.Replace(IO.File.ReadAllText(config), "<value>.*</value>", $"<value>{UpdateServer.Address}</value>"))
+        Dim asked = UpdateServer.Requests.GetOrAdd("/surum.txt", 0)
+        Using program = Process.Start("mono", """" & IO.Path.Combine(folder, "talratra.exe") & """")
+            Try
+                Dim waited = Stopwatch.StartNew()
+                Do While UpdateServer.Requests("/surum.txt") = asked AndAlso waited.Elapsed.TotalSeconds < 60
+                    Threading.Thread.Sleep(100)
+                Loop
+                Assert.Equal(asked + 1, UpdateServer.Requests("/surum.txt"))
+            Finally
+                program.Kill()
+            End Try
+        End Using
+    End Sub
 End Class

@@ -148,16 +148,13 @@ Namespace My
             End Set
         End Property
         
-        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("https://updates.example/")>  _
-        Public Property GuncellemeAdresi() As String
+        Public ReadOnly Property GuncellemeAdresi() As String
             Get
                 Return CType(Me("GuncellemeAdresi"),String)
             End Get
-            Set
-                Me("GuncellemeAdresi") = value
-            End Set
         End Property
     End Class
 End Namespace
