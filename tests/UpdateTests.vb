@@ -42,10 +42,7 @@ Public Class UpdateTests
         Dim asked = UpdateServer.Requests.GetOrAdd("/surum.txt", 0)
         Using program = Process.Start("mono", """" & IO.Path.Combine(folder, "talratra.exe") & """")
             Try
-                Dim waited = Stopwatch.StartNew()
-                Do While UpdateServer.Requests("/surum.txt") = asked AndAlso waited.Elapsed.TotalSeconds < 60
-                    Threading.Thread.Sleep(100)
-                Loop
+                Ui.WaitFor(Function() UpdateServer.Requests("/surum.txt") > asked, 60)
                 Assert.Equal(asked + 1, UpdateServer.Requests("/surum.txt"))
             Finally
                 program.Kill()
