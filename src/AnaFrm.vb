@@ -68,13 +68,12 @@ Partial Public Class AnaFrm
     Public Sub CheckForUpdates()
 
 
-        ' End stops the whole application at once, not just this method.
         If My.Computer.Network.IsAvailable = False Then
-            End
+            Exit Sub
         End If
-        ' From here on any failing line is skipped, and the next line runs with the variables left
-        ' as they were.
-        On Error Resume Next
+        ' From here on a failing line, such as a request that cannot reach the address, ends the check
+        ' quietly.
+        On Error GoTo GuncellemeYok
         Dim Request As System.Net.HttpWebRequest
         Dim Response As System.Net.HttpWebResponse
         Dim reader As System.IO.StreamReader
@@ -87,15 +86,18 @@ Partial Public Class AnaFrm
         reader = New System.IO.StreamReader(Response.GetResponseStream())
         Dim OnlineRead As String
         OnlineRead = reader.ReadToEnd()
+        reader.Close()
+        Response.Close()
         Dim VersiyonBilgisi As String = Application.ProductVersion
 
-        If OnlineRead.Contains(VersiyonBilgisi) Then
+        ' surum.txt holds the version on offer; any other than the running one is an update.
+        If OnlineRead.Contains(VersiyonBilgisi) = False Then
             MsgBox("Güncelleme Gelmiş Lütfen Yapınız...", , )
             Label1.Text = "Güncelleme Geldi"
-        Else
             WebBrowser1.Navigate(My.Settings.GuncellemeAdresi & "setup.exe")
 
         End If
+GuncellemeYok:
     End Sub
 
 
@@ -401,6 +403,8 @@ Partial Public Class AnaFrm
                 Exit Sub
             End If
 
+            ' The target path gets the selected format's extension, as KodlamaOncesiUygulamalar gives it.
+            KodlananHedefKlasorAdı = HedefKlasorYoluTxt.Text & CombodanUzantiSec.SelectedItem.Substring(0, 4)
             'If file exists and overwrite is not checked then ask the user if they want to overwrite or not
             If My.Computer.FileSystem.FileExists(KodlananHedefKlasorAdı) And tsAyniDsyVarUstuneYazsinmi.Checked = False Then
                 DialogResult = (MessageBox.Show("Çıkış dosyası zaten belirtilen yolda Var. Eski dosya üzerine yazmak istiyor musunuz?" + vbCrLf + vbCrLf + _
@@ -590,7 +594,8 @@ Partial Public Class AnaFrm
     ''' </summary>
     Public Sub KodlamaOlayindanCik(ByVal sender As Object, ByVal e As System.EventArgs)
         'Routine to use when the encode has finished processing
-        If Kodlamaiptali = True Then    'If the encoding is cancled then display this message
+        ' ffmpeg ends with a non-zero exit code when it fails, e.g. on a source it cannot read.
+        If Kodlamaiptali = True OrElse sender.ExitCode <> 0 Then    'If the encoding is cancled or failed then display this message
             tsDurumLbl.Text = "Durum: Kodlama iptal edildi"
             If tsSesliMesajVer.Checked = True Then Beep()  'Play sound bip if user wants to hear it
             System.Threading.Thread.Sleep(500)
@@ -699,14 +704,14 @@ Partial Public Class AnaFrm
                                 x264MP4presetYolu = .FileName
                                 My.Settings.x264PresetDsyYeri = .FileName
                             Else
-                                ' Leaving here resets only the buttons. KodlamaBaslangici stays
-                                ' True.
+                                KodlamaBaslangici = False
                                 tsiptal.Enabled = False
                                 tsBasla.Enabled = True
                                 Exit Sub
                             End If
                         End With
                     Else
+                        KodlamaBaslangici = False
                         tsiptal.Enabled = False
                         tsBasla.Enabled = True
                         Exit Sub
@@ -760,7 +765,8 @@ Partial Public Class AnaFrm
     Public Sub AnaKoadalamaYap()
 
         Try
-            'Set the target program to run
+            'Set the target program to run; the previous one has exited
+            If IsNothing(Surec) = False Then Surec.Dispose()
             Surec = New System.Diagnostics.Process
             ' KodlamaOlayindanCik is raised on the form's UI thread, the only one that may touch controls.
             Surec.SynchronizingObject = Me
@@ -865,10 +871,10 @@ Partial Public Class AnaFrm
                     KalanSure = System.TimeSpan.FromSeconds(OrtalamaSure * (tsPBKodlama.Maximum - tsPBKodlama.Value))
 
                     'Update elapsed encoding time label
-                    LblSure.Text = "Geçen Süre:" & String.Format("{0:00}:{1:00}:{2:00}", KodlamaGecmisZamani2.TotalHours, KodlamaGecmisZamani2.Minutes, KodlamaGecmisZamani2.Seconds)
+                    LblSure.Text = "Geçen Süre:" & String.Format("{0:00}:{1:00}:{2:00}", Int(KodlamaGecmisZamani2.TotalHours), KodlamaGecmisZamani2.Minutes, KodlamaGecmisZamani2.Seconds)
 
                     'Update estimated remaining encoding time label
-                    LblKalanSure.Text = "Kalan Süre: " & String.Format("{0:00}:{1:00}:{2:00}", KalanSure.TotalHours, KalanSure.Minutes, KalanSure.Seconds)
+                    LblKalanSure.Text = "Kalan Süre: " & String.Format("{0:00}:{1:00}:{2:00}", Int(KalanSure.TotalHours), KalanSure.Minutes, KalanSure.Seconds)
                 End If
 
                 'ffmpeg writes Lsize in its final report when the encode was successful

@@ -64,6 +64,21 @@ Public Class EncodeTests
                End Sub)
     End Sub
 
+    ''' <summary>ffmpeg that fails, here on a source it cannot read, ends with no final report.</summary>
+    <Fact>
+    Public Sub FailingFfmpegIsNotReportedAsDone()
+        Dim source = Path.Combine(NewFolder(), "bozuk.mp4")
+        File.WriteAllText(source, "video değil")
+        Ui.Run(Sub(user)
+                   Dim main = Ui.ShowMain(source, Path.Combine(NewFolder(), "klip_Encoded"))
+                   Dim states = Ui.Texts(main.tsDurumLbl)
+                   main.tsBasla.PerformClick()
+                   Ui.WaitFor(Function() main.KaynakDosyaYoluTxt.Text = "")
+                   Assert.DoesNotContain("Durum: Tamamlandı!", states)
+                   Assert.Contains("Durum: Kodlama iptal edildi", states)
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub IptalStopsFfmpeg()
         Dim target = Path.Combine(NewFolder(), "uzun_Encoded")

@@ -32,13 +32,18 @@ Public Class StartChecksTests
 
     <Fact>
     Public Sub ExistingOutputIsKeptWhenTheUserSaysNo()
-        Dim target = Path.Combine(NewFolder(), "klip_Encoded")
+        Dim folder = NewFolder()
+        Dim target = Path.Combine(folder, "klip_Encoded")
         File.WriteAllText(target & ".avi", "eski")
         Ui.Run(Sub(user)
-                   Dim main = Ui.ShowMain(Clip(4), target)
+                   Dim main = Ui.ShowMain(Clip(4), Path.Combine(folder, "baska"))
                    main.tsAyniDsyVarUstuneYazsinmi.Checked = False
-                   user.Press(target & ".avi", DialogResult.No)
+                   ' The target is picked after the start, without the extension that the format adds.
+                   user.ChooseFile("Video kaydetmek için dosya Adı", target)
+                   main.cDosyaSec.PerformClick()
+                   Dim asked = user.Press(target & ".avi", DialogResult.No)
                    main.tsBasla.PerformClick()
+                   Assert.True(asked())
                    Assert.Equal("Durum : Boşta", main.tsDurumLbl.Text)
                End Sub)
         Assert.Equal("eski", File.ReadAllText(target & ".avi"))

@@ -13,9 +13,11 @@ Friend Class Ui
 
     ''' <summary>Runs the steps on a new UI thread and rethrows what they throw.</summary>
     Friend Shared Sub Run(steps As Action(Of Ui))
-        ' Every start checks for updates: at the tests' own server, which has none unless a test says so.
+        ' Every start checks for updates: at the tests' own server, which offers the running version, so no
+        ' update, unless a test says so. This is the program's own version, as Application.ProductVersion
+        ' gives it to the program.
         talratra.My.MySettings.Default("GuncellemeAdresi") = UpdateServer.Address
-        UpdateServer.Surum = ""
+        UpdateServer.Surum = GetType(AnaFrm).Assembly.GetCustomAttributes(GetType(Reflection.AssemblyInformationalVersionAttribute), False).Cast(Of Reflection.AssemblyInformationalVersionAttribute).Single().InformationalVersion
         Dim failure As Exception = Nothing
         Dim thread As New Threading.Thread(
             Sub()

@@ -14,8 +14,6 @@ Friend Module UpdateServer
         probe.Start()
         port = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
         probe.Stop()
-        ' The program leaves each response open: many starts in one test run must not wait for a connection.
-        Net.ServicePointManager.DefaultConnectionLimit = 1000
         Dim listener As New Net.HttpListener
         listener.Prefixes.Add($"http://127.0.0.1:{port}/")
         listener.Start()
