@@ -758,11 +758,11 @@ GuncellemeYok:
         End With
 
         'Run the main encoding loop on the UI thread; it pumps the form's messages itself
-        AnaKoadalamaYap()
+        AnaKodlamaYap()
     End Sub
 
 
-    Public Sub AnaKoadalamaYap()
+    Public Sub AnaKodlamaYap()
 
         Try
             'Set the target program to run; the previous one has exited
@@ -808,43 +808,43 @@ GuncellemeYok:
                 'Display the log line in the text box
                 txtFFMpegOutput.AppendText(MetinAkisi & vbCrLf)
 
-                Dim a_points As Integer
+                Dim commaPosition As Integer
                 Dim Hourstxt As String
-                Dim Miuntestxt As String
+                Dim Minutestxt As String
                 Dim Secondstxt As String
-                Dim TimeSpan As TimeSpan
-                Dim positiontext As Integer
-                Dim positiontext2 As Integer
+                Dim duration As TimeSpan
+                Dim timePosition As Integer
+                Dim bitratePosition As Integer
 
                 If LTrim(MetinAkisi).StartsWith("Duration:") Then
                     ' Cancel becomes available only once ffmpeg has printed the input duration.
                     tsiptal.Enabled = True  'Ensure that stop button is enabled
                     'Obtain the duration of the input file
-                    a_points = MetinAkisi.IndexOf(",")
+                    commaPosition = MetinAkisi.IndexOf(",")
                     ' ffmpeg prints two leading spaces before "Duration: ", so the time starts at
                     ' index 12 and ends at the first comma. Example: "  Duration: 00:01:23.45,
-                    ' start: 0.000000" gives a_points 22 and the text "00:01:23.45".
-                    Dim donutranzaksiyon As String = MetinAkisi.Substring(12, a_points - 12)
+                    ' start: 0.000000" gives commaPosition 22 and the text "00:01:23.45".
+                    Dim durationText As String = MetinAkisi.Substring(12, commaPosition - 12)
                     'Split the hh:mm:ss duration into its parts
-                    Hourstxt = Val(donutranzaksiyon.Substring(0, 2))
-                    Miuntestxt = Val(donutranzaksiyon.Substring(3, 2))
-                    Secondstxt = Val(donutranzaksiyon.Substring(6, 2))
-                    TimeSpan = New System.TimeSpan(Hourstxt, Miuntestxt, Secondstxt)
-                    tsUzunluk.Text = "Uzunluk: " & TimeSpan.ToString
+                    Hourstxt = Val(durationText.Substring(0, 2))
+                    Minutestxt = Val(durationText.Substring(3, 2))
+                    Secondstxt = Val(durationText.Substring(6, 2))
+                    duration = New System.TimeSpan(Hourstxt, Minutestxt, Secondstxt)
+                    tsUzunluk.Text = "Uzunluk: " & duration.ToString
                     ' This is a whole number of seconds, and it becomes the progress bar Maximum,
                     ' e.g. 83.
-                    KodlamaSuresi = TimeSpan.TotalSeconds   'Total seconds of the file being processed
+                    KodlamaSuresi = duration.TotalSeconds   'Total seconds of the file being processed
                     tsPBKodlama.Maximum = KodlamaSuresi     'Set the maximum of the progress bar to the total time
                     tsDahiliPozisyon.Text = "Pozisyon: ..."
 
                 ElseIf MetinAkisi.Contains("time=") Then    'Obtain the current encoded time from the progress line
-                    positiontext = MetinAkisi.IndexOf("time=")
-                    positiontext2 = MetinAkisi.IndexOf("bitrate=", positiontext)
+                    timePosition = MetinAkisi.IndexOf("time=")
+                    bitratePosition = MetinAkisi.IndexOf("bitrate=", timePosition)
                     ' The value is the text between "time=" and "bitrate=", in seconds ("time=41.60") or,
                     ' from today's ffmpeg, as hh:mm:ss ("time=00:00:41.60"). Each part is read with Val,
                     ' which stops at the first other character; both give 41.6, and the Integer
                     ' assignment rounds it to 42.
-                    For Each zamanParcasi As String In MetinAkisi.Substring(positiontext + 5, (positiontext2 - positiontext - 5)).Split(":"c)
+                    For Each zamanParcasi As String In MetinAkisi.Substring(timePosition + 5, bitratePosition - timePosition - 5).Split(":"c)
                         ilerlemeBarDegeri = ilerlemeBarDegeri * 60 + Val(zamanParcasi)
                     Next
 
@@ -860,18 +860,18 @@ GuncellemeYok:
 
 
                 'Elapsed time since ffmpeg was started
-                Dim KodlamaGecmisZamani2 As System.TimeSpan = (System.TimeSpan.FromMilliseconds(System.Environment.TickCount - KodlamaBaslamaSuresi))
+                Dim KodlamaGecmisZamani As System.TimeSpan = System.TimeSpan.FromMilliseconds(System.Environment.TickCount - KodlamaBaslamaSuresi)
 
                 'Update the timers only when the duration and the position are known
                 If KodlamaSuresi >= 1 AndAlso ilerlemeBarDegeri >= 1 Then
                     'Average time per encoded second
-                    OrtalamaSure = (KodlamaGecmisZamani2.TotalSeconds / tsPBKodlama.Value)
+                    OrtalamaSure = KodlamaGecmisZamani.TotalSeconds / tsPBKodlama.Value
 
                     'Estimated time remaining for the encoding task
                     KalanSure = System.TimeSpan.FromSeconds(OrtalamaSure * (tsPBKodlama.Maximum - tsPBKodlama.Value))
 
                     'Update elapsed encoding time label
-                    LblSure.Text = "Geçen Süre:" & String.Format("{0:00}:{1:00}:{2:00}", Int(KodlamaGecmisZamani2.TotalHours), KodlamaGecmisZamani2.Minutes, KodlamaGecmisZamani2.Seconds)
+                    LblSure.Text = "Geçen Süre:" & String.Format("{0:00}:{1:00}:{2:00}", Int(KodlamaGecmisZamani.TotalHours), KodlamaGecmisZamani.Minutes, KodlamaGecmisZamani.Seconds)
 
                     'Update estimated remaining encoding time label
                     LblKalanSure.Text = "Kalan Süre: " & String.Format("{0:00}:{1:00}:{2:00}", Int(KalanSure.TotalHours), KalanSure.Minutes, KalanSure.Seconds)
