@@ -289,7 +289,7 @@ GuncellemeYok:
     End Sub
 
 
-    Private Sub KlasorSecBtn_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub KlasorSecBtn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles KlasorSecBtn.Click
         On Error Resume Next
         cMnKlasorSecimi.Show(sender, New Point(0, sender.height), ToolStripDropDownDirection.BelowRight)
 
@@ -323,7 +323,7 @@ GuncellemeYok:
         txtFFMpegOutput.Clear()
     End Sub
 
-    Private Sub cmbSelectExtension_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CombodanUzantiSec.SelectedValueChanged
+    Private Sub CombodanUzantiSec_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CombodanUzantiSec.SelectedValueChanged
         'Save the selected file extension for the next time the program is used
         My.Settings.Comboindexi = CombodanUzantiSec.SelectedIndex
         My.Settings.Save()
@@ -339,14 +339,14 @@ GuncellemeYok:
         My.Settings.Save()
     End Sub
 
-    Private Sub tsTop_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles tsUstToolTipBar.MouseDown
+    Private Sub tsUstToolTipBar_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles tsUstToolTipBar.MouseDown
 
         'Set the starting value for where the mouse clicked down on this control
         BaslamaYeriX = e.X
         BaslamaYeriY = e.Y
     End Sub
 
-    Private Sub tsTop_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles tsUstToolTipBar.MouseMove
+    Private Sub tsUstToolTipBar_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles tsUstToolTipBar.MouseMove
 
         ' The mouse position is relative to the toolbar, which moves with the form, so the offset
         ' from the press point is the move. Pressing at (10,5) and moving to (15,7) shifts the
@@ -565,7 +565,7 @@ GuncellemeYok:
         tsBasla.PerformClick()
     End Sub
 
-    Private Sub tsbtnDegerSıfırla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsDegerSıfırla.Click
+    Private Sub tsDegerSıfırla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsDegerSıfırla.Click
         DegerleriSil()
     End Sub
 
@@ -904,10 +904,5 @@ GuncellemeYok:
 
     Private Sub pnlMain_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pnlMain.Paint
 
-    End Sub
-
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KlasorSecBtn.Click
-        On Error Resume Next
-        cMnKlasorSecimi.Show(sender, New Point(0, sender.height), ToolStripDropDownDirection.BelowRight)
     End Sub
 End Class
