@@ -92,7 +92,7 @@ Partial Public Class AnaFrm
 
         ' surum.txt holds the version on offer; any other than the running one is an update.
         If OnlineRead.Contains(VersiyonBilgisi) = False Then
-            MsgBox("Güncelleme Gelmiş Lütfen Yapınız...", , )
+            MsgBox("Güncelleme Gelmiş Lütfen Yapınız...")
             Label1.Text = "Güncelleme Geldi"
             WebBrowser1.Navigate(My.Settings.GuncellemeAdresi & "setup.exe")
 
@@ -126,7 +126,7 @@ GuncellemeYok:
     Private Sub AnaFrm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
         If My.Computer.Network.IsAvailable = False Then
-            MsgBox("Bilgisayarınız İnternete Bağlanamadı !", , )
+            MsgBox("Bilgisayarınız İnternete Bağlanamadı !")
 
         End If
         CheckForUpdates()
@@ -215,7 +215,6 @@ GuncellemeYok:
             'Show the context menu just below the button
         Else
             HedefKlasorYoluTxt.Text = GetSetting(Application.ProductName, "Ayarlar", "Saklama Dizini", "C:\Users\" + KullAdi + "\Videos\")
-            HedefKlasorYoluTxt.Text = HedefKlasorYoluTxt.Text
         End If
 
     End Sub
@@ -407,9 +406,9 @@ GuncellemeYok:
             KodlananHedefKlasorAdı = HedefKlasorYoluTxt.Text & CombodanUzantiSec.SelectedItem.Substring(0, 4)
             'If file exists and overwrite is not checked then ask the user if they want to overwrite or not
             If My.Computer.FileSystem.FileExists(KodlananHedefKlasorAdı) And tsAyniDsyVarUstuneYazsinmi.Checked = False Then
-                DialogResult = (MessageBox.Show("Çıkış dosyası zaten belirtilen yolda Var. Eski dosya üzerine yazmak istiyor musunuz?" + vbCrLf + vbCrLf + _
+                DialogResult = MessageBox.Show("Çıkış dosyası zaten belirtilen yolda Var. Eski dosya üzerine yazmak istiyor musunuz?" + vbCrLf + vbCrLf + _
                 "Seçenekler menüsünde oto-üstüne yazmak özelliğini kapatabilirsiniz." + vbCrLf + vbCrLf + "Başka Yazın / Eski Dosyayı değiştirin?", KodlananHedefKlasorAdı, _
-                MessageBoxButtons.YesNoCancel, MessageBoxIcon.Information))
+                MessageBoxButtons.YesNoCancel, MessageBoxIcon.Information)
 
                 If DialogResult = Windows.Forms.DialogResult.No Or DialogResult = Windows.Forms.DialogResult.Cancel Then
                     Exit Sub
@@ -689,8 +688,8 @@ GuncellemeYok:
                 'Check that the libx264-hq.ffpreset exists before trying to use it
                 If My.Computer.FileSystem.FileExists(My.Settings.x264PresetDsyYeri) = False Then
                     'If the file cannot be found then ask for the path
-                    DialogResult = (MessageBox.Show("libx264-hq.ffpreset dosya  yerini bulun " & My.Settings.x264PresetDsyYeri & " Hangi formatta kodlamak için gereklidir..", _
-                        " .264 Dosya Bulunamadı!", MessageBoxButtons.YesNo, MessageBoxIcon.Error))
+                    DialogResult = MessageBox.Show("libx264-hq.ffpreset dosya  yerini bulun " & My.Settings.x264PresetDsyYeri & " Hangi formatta kodlamak için gereklidir..", _
+                        " .264 Dosya Bulunamadı!", MessageBoxButtons.YesNo, MessageBoxIcon.Error)
                     If DialogResult = Windows.Forms.DialogResult.Yes Then
                         tsDsyAc.Enabled = True
                         Dim FileDlg As New OpenFileDialog
