@@ -14,7 +14,7 @@ Partial Class FrmHkk
         End Try
     End Sub
     Friend WithEvents DuzenPaneli As System.Windows.Forms.TableLayoutPanel
-    Friend WithEvents LbelProgEtiketi As System.Windows.Forms.Label
+    Friend WithEvents LblProgEtiketi As System.Windows.Forms.Label
     Friend WithEvents LblVersiyon As System.Windows.Forms.Label
     Friend WithEvents LblSrktAdi As System.Windows.Forms.Label
     Friend WithEvents BilgiTxt As System.Windows.Forms.TextBox
@@ -30,7 +30,7 @@ Partial Class FrmHkk
     Private Sub InitializeComponent()
         Me.DuzenPaneli = New System.Windows.Forms.TableLayoutPanel()
         Me.LogoPic = New System.Windows.Forms.PictureBox()
-        Me.LbelProgEtiketi = New System.Windows.Forms.Label()
+        Me.LblProgEtiketi = New System.Windows.Forms.Label()
         Me.LblVersiyon = New System.Windows.Forms.Label()
         Me.LblEtiket = New System.Windows.Forms.Label()
         Me.LblSrktAdi = New System.Windows.Forms.Label()
@@ -48,7 +48,7 @@ Partial Class FrmHkk
         Me.DuzenPaneli.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 42.85714!))
         Me.DuzenPaneli.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 57.14286!))
         Me.DuzenPaneli.Controls.Add(Me.LogoPic, 0, 0)
-        Me.DuzenPaneli.Controls.Add(Me.LbelProgEtiketi, 1, 0)
+        Me.DuzenPaneli.Controls.Add(Me.LblProgEtiketi, 1, 0)
         Me.DuzenPaneli.Controls.Add(Me.LblVersiyon, 1, 1)
         Me.DuzenPaneli.Controls.Add(Me.LblEtiket, 1, 2)
         Me.DuzenPaneli.Controls.Add(Me.LblSrktAdi, 1, 3)
@@ -87,17 +87,17 @@ Partial Class FrmHkk
         Me.LogoPic.TabIndex = 0
         Me.LogoPic.TabStop = False
         '
-        'LbelProgEtiketi
+        'LblProgEtiketi
         '
-        Me.LbelProgEtiketi.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.LbelProgEtiketi.Location = New System.Drawing.Point(134, 0)
-        Me.LbelProgEtiketi.Margin = New System.Windows.Forms.Padding(6, 0, 3, 0)
-        Me.LbelProgEtiketi.MaximumSize = New System.Drawing.Size(0, 17)
-        Me.LbelProgEtiketi.Name = "LbelProgEtiketi"
-        Me.LbelProgEtiketi.Size = New System.Drawing.Size(164, 15)
-        Me.LbelProgEtiketi.TabIndex = 0
-        Me.LbelProgEtiketi.Text = "Product Name"
-        Me.LbelProgEtiketi.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LblProgEtiketi.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.LblProgEtiketi.Location = New System.Drawing.Point(134, 0)
+        Me.LblProgEtiketi.Margin = New System.Windows.Forms.Padding(6, 0, 3, 0)
+        Me.LblProgEtiketi.MaximumSize = New System.Drawing.Size(0, 17)
+        Me.LblProgEtiketi.Name = "LblProgEtiketi"
+        Me.LblProgEtiketi.Size = New System.Drawing.Size(164, 15)
+        Me.LblProgEtiketi.TabIndex = 0
+        Me.LblProgEtiketi.Text = "Product Name"
+        Me.LblProgEtiketi.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'LblVersiyon
         '

@@ -10,17 +10,17 @@ Public NotInheritable Class FrmHkk
     Private Sub FrmHkk_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Başlık ayarla 
-        Dim uygulamAdi As String
+        Dim uygulamaAdi As String
         If My.Application.Info.Title <> "" Then
-            uygulamAdi = My.Application.Info.Title
+            uygulamaAdi = My.Application.Info.Title
         Else
             ' Used only when the assembly title is empty.
-            uygulamAdi = System.IO.Path.GetFileNameWithoutExtension(My.Application.Info.AssemblyName)
+            uygulamaAdi = System.IO.Path.GetFileNameWithoutExtension(My.Application.Info.AssemblyName)
         End If
-        Me.Text = String.Format("About {0}", uygulamAdi)
+        Me.Text = String.Format("About {0}", uygulamaAdi)
 
         '   Hakkında yazı alanınları dolduldu
-        LbelProgEtiketi.Text = My.Application.Info.ProductName
+        LblProgEtiketi.Text = My.Application.Info.ProductName
         LblVersiyon.Text = String.Format("Version {0}", My.Application.Info.Version.ToString)
 
         LblEtiket.Text = My.Application.Info.Copyright

@@ -10,7 +10,7 @@ Public Class AboutTests
                                                                     Assert.Equal(main.Top, about.Top)
                                                                     Assert.Equal(main.Left + main.Width - about.Width, about.Left)
                                                                     Assert.Equal("About Video Dönüştürücü", about.Text)
-                                                                    Assert.Equal("Video Dönüştürücü", about.LbelProgEtiketi.Text)
+                                                                    Assert.Equal("Video Dönüştürücü", about.LblProgEtiketi.Text)
                                                                     Assert.Equal("Version 1.0.0.0", about.LblVersiyon.Text)
                                                                     Assert.Equal("Copyright © BRIROREN", about.LblEtiket.Text)
                                                                     Assert.Equal("BRIROREN", about.LblSrktAdi.Text)
