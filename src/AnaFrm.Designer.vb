@@ -441,7 +441,7 @@ Partial Class AnaFrm
         Me.tsDsyAc.AutoSize = False
         Me.tsDsyAc.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsDosyaAc, Me.tsKlasorAc})
         Me.tsDsyAc.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.tsDsyAc.Image = My.Resources.Resources.df
+        Me.tsDsyAc.Image = My.Resources.Resources.dosya_ac
         Me.tsDsyAc.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.tsDsyAc.Name = "tsDsyAc"
         Me.tsDsyAc.Size = New System.Drawing.Size(120, 37)
@@ -460,7 +460,7 @@ Partial Class AnaFrm
         '
         'tsKlasorAc
         '
-        Me.tsKlasorAc.Image = My.Resources.Resources.upens
+        Me.tsKlasorAc.Image = My.Resources.Resources.klasor_ac
         Me.tsKlasorAc.Name = "tsKlasorAc"
         Me.tsKlasorAc.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) _
             Or System.Windows.Forms.Keys.F), System.Windows.Forms.Keys)
@@ -557,7 +557,7 @@ Partial Class AnaFrm
         Me.tsYardim.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
         Me.tsYardim.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem3, Me.tsYardimMesajiAc, Me.tsHakkinda})
         Me.tsYardim.Font = New System.Drawing.Font("Arial", 8.0!)
-        Me.tsYardim.Image = My.Resources.Resources.sdf
+        Me.tsYardim.Image = My.Resources.Resources.yardim
         Me.tsYardim.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.tsYardim.Name = "tsYardim"
         Me.tsYardim.Size = New System.Drawing.Size(60, 37)
@@ -571,7 +571,7 @@ Partial Class AnaFrm
         '
         'tsYardimMesajiAc
         '
-        Me.tsYardimMesajiAc.Image = My.Resources.Resources.bs
+        Me.tsYardimMesajiAc.Image = My.Resources.Resources.yardim_mesaji
         Me.tsYardimMesajiAc.Name = "tsYardimMesajiAc"
         Me.tsYardimMesajiAc.Size = New System.Drawing.Size(160, 22)
         Me.tsYardimMesajiAc.Text = "Yardım Mesajı"
@@ -579,7 +579,7 @@ Partial Class AnaFrm
         '
         'tsHakkinda
         '
-        Me.tsHakkinda.Image = My.Resources.Resources.bfdb
+        Me.tsHakkinda.Image = My.Resources.Resources.hakkinda
         Me.tsHakkinda.Name = "tsHakkinda"
         Me.tsHakkinda.Size = New System.Drawing.Size(160, 22)
         Me.tsHakkinda.Text = "Program Hakkında"
@@ -615,7 +615,7 @@ Partial Class AnaFrm
         '
         'KlasorSecBtn
         '
-        Me.KlasorSecBtn.BackgroundImage = My.Resources.Resources.upens
+        Me.KlasorSecBtn.BackgroundImage = My.Resources.Resources.klasor_ac
         Me.KlasorSecBtn.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.KlasorSecBtn.Location = New System.Drawing.Point(4, 111)
         Me.KlasorSecBtn.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)

@@ -78,7 +78,7 @@ Partial Class FrmHkk
         'LogoPic
         '
         Me.LogoPic.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.LogoPic.Image = My.Resources.Resources.swsr
+        Me.LogoPic.Image = My.Resources.Resources.logo
         Me.LogoPic.Location = New System.Drawing.Point(3, 3)
         Me.LogoPic.Name = "LogoPic"
         Me.DuzenPaneli.SetRowSpan(Me.LogoPic, 6)

@@ -54,9 +54,9 @@ Namespace My.Resources
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
-        Friend ReadOnly Property bfdb() As System.Drawing.Bitmap
+        Friend ReadOnly Property hakkinda() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("bfdb", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("hakkinda", resourceCulture)
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -64,9 +64,9 @@ Namespace My.Resources
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
-        Friend ReadOnly Property bs() As System.Drawing.Bitmap
+        Friend ReadOnly Property yardim_mesaji() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("bs", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("yardim_mesaji", resourceCulture)
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -84,9 +84,9 @@ Namespace My.Resources
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
-        Friend ReadOnly Property df() As System.Drawing.Bitmap
+        Friend ReadOnly Property dosya_ac() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("df", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("dosya_ac", resourceCulture)
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -114,9 +114,9 @@ Namespace My.Resources
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
-        Friend ReadOnly Property sdf() As System.Drawing.Bitmap
+        Friend ReadOnly Property yardim() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("sdf", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("yardim", resourceCulture)
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -134,9 +134,9 @@ Namespace My.Resources
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
-        Friend ReadOnly Property swsr() As System.Drawing.Bitmap
+        Friend ReadOnly Property logo() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("swsr", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("logo", resourceCulture)
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -154,9 +154,9 @@ Namespace My.Resources
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
-        Friend ReadOnly Property upens() As System.Drawing.Bitmap
+        Friend ReadOnly Property klasor_ac() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("upens", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("klasor_ac", resourceCulture)
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
