@@ -1,7 +1,7 @@
 Imports System.IO
 Imports talratra.My
 
-''' <summary>The main window's jobs besides encoding, each through its own handler.</summary>
+''' <summary>The main window's actions besides encoding, each through its own handler.</summary>
 Public Class MainWindowTests
 
     <Fact>
