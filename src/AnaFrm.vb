@@ -8,7 +8,6 @@ Partial Public Class AnaFrm
     ''' Default thread count until a choice is made in tsComboSatirlari.
     ''' </summary>
     Dim KodlananKonuSayisi As Integer = System.Environment.ProcessorCount
-    Dim KodlananKonu As System.Threading.Thread
     Dim KodlananExeKomut As String
     Dim KodlananPresetKomutYolu As String
     Dim KodlananFFMPEGYolu As String
